@@ -1,0 +1,15 @@
+Option Strict Off
+Option Explicit On
+Module EventAPC
+    ''' <summary>
+    ''' hEvent must be the same handle later passed to RemoveApcFunc.
+    ''' </summary>
+    Public Declare Function RegisterApcFunc Lib "EventAPC.dll" (ByRef hEvent As Integer, ByVal MyApcFunc As dele1, ByVal parm As Integer) As Integer
+    Public Declare Sub RemoveApcFunc Lib "EventAPC.dll" (ByRef hEvent As Integer)
+    Public Delegate Sub dele1(ByVal Param As Integer)
+    ''' <summary>
+    ''' Form1 treats any nonzero result as failure.
+    ''' </summary>
+    Public Const EventAPC_NoError = 0
+    Public Const EventAPC_ThreadError = 1
+End Module
