@@ -5,7 +5,8 @@
  * Only the members that the programs call are here. Its settings come from the environment:
  *   PISO725_BOARDS  the number of cards that PISO725_SearchCard finds (default 1)
  *   PISO725_DI      a text file holding the 8 input lines as one number 0-255 (missing file: 0);
- *                   it is read each time the input port is read, and watched for interrupts.
+ *                   it is read each time the input port is read, and watched for interrupts;
+ *                   while it holds no number (being written) the lines stay as they were.
  */
 #include <errno.h>
 #include <pthread.h>
@@ -115,18 +116,24 @@ static int boards(void)
     return count != NULL ? atoi(count) : 1;
 }
 
+static int inputs; /* the input lines as last read */
+
 static int read_inputs(void)
 {
     const char *path = getenv("PISO725_DI");
     FILE *file;
-    int value = 0;
+    int value = 0, got = 1;
 
     if (path != NULL && (file = fopen(path, "r")) != NULL) {
-        if (fscanf(file, "%d", &value) != 1)
-            value = 0;
+        got = fscanf(file, "%d", &value) == 1; /* no number yet: the file is being written */
         fclose(file);
     }
-    return value & 0xFF;
+    pthread_mutex_lock(&lock);
+    if (got)
+        inputs = value & 0xFF;
+    value = inputs;
+    pthread_mutex_unlock(&lock);
+    return value;
 }
 
 short PISO725_DriverInit(void)
