@@ -40,9 +40,9 @@ Module Harness
 
     ''' <summary>
     ''' Runs action (showing a form, a click) while a timer answers each message box with its first
-    ''' button, noting its text (Mono's message box keeps it in msgbox_text), and takes the script's steps: each step runs once the condition
-    ''' that the step before it yielded holds. Past ten seconds the script is disposed, which runs
-    ''' its Finally. Returns the texts of the boxes answered.
+    ''' button, noting its text (Mono's message box keeps it in msgbox_text), and takes the script's
+    ''' steps: each step runs once the condition that the step before it yielded holds. Past ten
+    ''' seconds the script is disposed, which runs its Finally. Returns the texts of the boxes answered.
     ''' </summary>
     Function Answering(ByVal action As Action, Optional ByVal script As IEnumerable(Of Func(Of Boolean)) = Nothing) As List(Of String)
         Dim said As New List(Of String)
