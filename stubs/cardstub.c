@@ -182,7 +182,7 @@ short PISO725_InputByte(int port)
 /* Interrupts: a thread watches the inputs file; each change sets the bits that rose in the high
  * flags and the bits that fell in the low flags, and signals the installed event. */
 static pthread_t watcher;
-static int watching, watched_event;
+static int watching, watched_event, watched_inputs;
 static short high_flags, low_flags;
 
 static int still_watching(void)
@@ -196,7 +196,7 @@ static int still_watching(void)
 
 static void *watch_inputs(void *unused)
 {
-    int last = read_inputs(), now;
+    int last = watched_inputs, now;
 
     while (still_watching()) {
         usleep(20000);
@@ -228,6 +228,7 @@ short PISO725_IntInstall(short board, int *event)
     PISO725_IntRemove();
     high_flags = low_flags = 0;
     watched_event = *event;
+    watched_inputs = read_inputs(); /* changes count from the install on */
     watching = 1;
     if (pthread_create(&watcher, NULL, watch_inputs, NULL) != 0) {
         watching = 0;
