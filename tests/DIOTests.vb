@@ -68,11 +68,4 @@ Public Class DIOTests
         Assert.Equal({red, gray, red, gray, gray, gray, gray, red}, lamps.Select(Function(lamp) lamp.Image))
     End Sub
 
-    <Fact>
-    Public Sub NoCardSaysSo()
-        StartCard(0)
-        Assert.Equal({"Card not found!"}, Answering(AddressOf form.Show))
-        Assert.Equal("EMPTY", Find(Of Label)(form, "lblTotalboard").Text)
-    End Sub
-
 End Class

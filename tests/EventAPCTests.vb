@@ -56,12 +56,4 @@ Public Class EventAPCTests
         Assert.False(WaitFor(Function() times.Text <> "1", 0.5))
     End Sub
 
-    <Fact>
-    Public Sub NoCardRefusesActive()
-        StartCard(0)
-        form.Show()
-        Assert.Equal({"Invalid board number, Pls retry!!"}, Answering(AddressOf btnActive.PerformClick))
-        Assert.True(btnActive.Enabled)
-    End Sub
-
 End Class

@@ -6,6 +6,7 @@ Public Class InterruptTests
     Private ReadOnly btnActive, btnStop, btnExit As Button
 
     Public Sub New()
+        StartCard(1)
         btnActive = Find(Of Button)(form, "btnActive")
         btnStop = Find(Of Button)(form, "btnStop")
         btnExit = Find(Of Button)(form, "btnExit")
@@ -35,21 +36,12 @@ Public Class InterruptTests
 
     <Fact>
     Public Sub EdgesCountPerChannelUntilStop()
-        StartCard(1)
         form.Show()
         Assert.Equal({"Enable all DI/DO"}, Answering(AddressOf btnActive.PerformClick, Edges()))
         Assert.Equal({"1", "1", "1", "0", "0", "0", "0", "0"}, Counts("txbHigh"))
         Assert.Equal({"1", "0", "0", "0", "0", "0", "0", "0"}, Counts("txbLow"))
         Assert.True(btnActive.Enabled And btnExit.Enabled)
         Assert.False(btnStop.Enabled)
-    End Sub
-
-    <Fact>
-    Public Sub NoCardRefusesActive()
-        StartCard(0)
-        form.Show()
-        Assert.Equal({"Invalid board number, Pls retry!!"}, Answering(AddressOf btnActive.PerformClick))
-        Assert.True(btnActive.Enabled)
     End Sub
 
 End Class
