@@ -185,20 +185,30 @@ static pthread_t watcher;
 static int watching, watched_event, watched_inputs;
 static short high_flags, low_flags;
 
-static int still_watching(void)
+/* A flag that another thread sets or reads. */
+static int flag_set(int *flag)
 {
     int yes;
     pthread_mutex_lock(&lock);
-    yes = watching;
+    yes = *flag;
     pthread_mutex_unlock(&lock);
     return yes;
+}
+
+/* Clears the flag that keeps the thread going, and waits for the thread to end. */
+static void stop(int *flag, pthread_t thread)
+{
+    pthread_mutex_lock(&lock);
+    *flag = 0;
+    pthread_mutex_unlock(&lock);
+    pthread_join(thread, NULL);
 }
 
 static void *watch_inputs(void *unused)
 {
     int last = watched_inputs, now;
 
-    while (still_watching()) {
+    while (flag_set(&watching)) {
         usleep(20000);
         if ((now = read_inputs()) == last)
             continue;
@@ -214,18 +224,13 @@ static void *watch_inputs(void *unused)
 
 short PISO725_IntRemove(void)
 {
-    if (still_watching()) {
-        pthread_mutex_lock(&lock);
-        watching = 0;
-        pthread_mutex_unlock(&lock);
-        pthread_join(watcher, NULL);
-    }
+    if (flag_set(&watching))
+        stop(&watching, watcher);
     return 0;
 }
 
 short PISO725_IntInstall(short board, int *event)
 {
-    PISO725_IntRemove();
     high_flags = low_flags = 0;
     watched_event = *event;
     watched_inputs = read_inputs(); /* changes count from the install on */
@@ -258,18 +263,9 @@ static struct {
     void (*callback)(int);
 } apc;
 
-static int apc_running(void)
-{
-    int yes;
-    pthread_mutex_lock(&lock);
-    yes = apc.running;
-    pthread_mutex_unlock(&lock);
-    return yes;
-}
-
 static void *run_apc(void *unused)
 {
-    while (apc_running())
+    while (flag_set(&apc.running))
         if (WaitForSingleObject(apc.event, 100) == 0)
             apc.callback(apc.parm);
     return NULL;
@@ -277,17 +273,12 @@ static void *run_apc(void *unused)
 
 void RemoveApcFunc(int *event)
 {
-    if (apc_running() && apc.event == *event) {
-        pthread_mutex_lock(&lock);
-        apc.running = 0;
-        pthread_mutex_unlock(&lock);
-        pthread_join(apc.thread, NULL);
-    }
+    if (flag_set(&apc.running) && apc.event == *event)
+        stop(&apc.running, apc.thread);
 }
 
 int RegisterApcFunc(int *event, void (*callback)(int), int parm)
 {
-    RemoveApcFunc(&apc.event);
     apc.event = *event;
     apc.callback = callback;
     apc.parm = parm;
