@@ -34,6 +34,13 @@ Public Class InterruptTests
         End Try
     End Function
 
+    ''' <summary>One edge, then the window is closed, as its title bar's close button does.</summary>
+    Private Iterator Function EdgeThenClose() As IEnumerable(Of Func(Of Boolean))
+        SetInputs(1)
+        Yield Function() Counts("txbHigh")(0) = "1"
+        form.Close()
+    End Function
+
     <Fact>
     Public Sub EdgesCountPerChannelUntilStop()
         form.Show()
@@ -42,6 +49,13 @@ Public Class InterruptTests
         Assert.Equal({"1", "0", "0", "0", "0", "0", "0", "0"}, Counts("txbLow"))
         Assert.True(btnActive.Enabled And btnExit.Enabled)
         Assert.False(btnStop.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowWhileActiveEndsTheWaitLoop()
+        form.Show()
+        Answering(AddressOf btnActive.PerformClick, EdgeThenClose()) ' returns once Active's loop ends
+        Assert.True(btnExit.Enabled And Not btnStop.Enabled)
     End Sub
 
 End Class

@@ -65,6 +65,9 @@ Public Class Form1
     ' Form Close
     ' ------------------------------------------------------------------
     Private Sub Form1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Exit is disabled only while the wait loop runs, so a close from the title bar then does
+        ' what Stop does: the loop ends and the interrupt and event are released.
+        If Not btnExit.Enabled Then btnStop_Click(sender, e)
         PISO725_DriverClose()
     End Sub
     ' End of Form Close

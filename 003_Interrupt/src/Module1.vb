@@ -8,7 +8,7 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Module Module1
 
-    Public Const INFINITE As Integer = &HFFFF  'Infinite timeout
+    Public Const INFINITE As Integer = &HFFFFFFFF  'Infinite timeout
     ''' <summary>
     ''' WaitForSingleObject returns this when the handle was signaled, rather than on timeout.
     ''' </summary>
