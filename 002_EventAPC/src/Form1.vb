@@ -29,6 +29,7 @@ Public Class Form1
     End Sub
 
     Private Sub Form1_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        If Not btnExit.Enabled Then btnStop_Click(sender, e) 'Closed from the title bar while active
         PISO725_DriverClose()
     End Sub
 

@@ -10,6 +10,6 @@ Module Module1
     ''' </summary>
     Declare Function CreateEvent Lib "kernel32" Alias "CreateEvent" (ByVal lpEventAttributes As Integer, ByVal bManualReset As Integer, ByVal bInitialState As Integer, ByVal lpName As Integer) As Integer
     Declare Function CloseHandle Lib "kernel32" Alias "CloseHandle" (ByVal hObject As Integer) As Integer
-    Public Const INFINITE = &HFFFF
+    Public Const INFINITE = &HFFFFFFFF
     Public Const WAIT_OBJECT_0 = 0
 End Module
