@@ -28,7 +28,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        wRtn = PISO725_SearchCard(wTotalBoards, &H800CFF)
+        wRtn = PISO725_SearchCard(wTotalBoards, PISO_725)
         If wRtn <> 0 Then
             MsgBox("Search Card Error! Error Code= " & Str(wRtn))
             Exit Sub

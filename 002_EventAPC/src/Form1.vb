@@ -15,7 +15,7 @@ Public Class Form1
             btnActive.Enabled = False
             Exit Sub
         Else
-            If PISO725_SearchCard(wTotalBoards, 8391935) <> 0 Then
+            If PISO725_SearchCard(wTotalBoards, PISO_725) <> 0 Then
                 MessageBox.Show("Search Card Error!!", "PISODIO Card Error") 'No card error
                 btnActive.Enabled = False
             Else

@@ -44,7 +44,7 @@ Public Class Form1
             Exit Sub
         End If
         ' Search PISO725 Card 
-        If (PISO725_SearchCard(wTotalBoards, &H800CFF) <> 0) Then
+        If (PISO725_SearchCard(wTotalBoards, PISO_725) <> 0) Then
             MessageBox.Show("Search Card Error!!", "PISODIO Card Error")
             btnActive.Enabled = False
         Else
