@@ -152,7 +152,7 @@ Public Class Form1
         Do While bStopProcess = False
 
             ' Keep checking the Event is set or not
-            If (WaitForSingleObject(hEvent, 300) = 0) Then
+            If (WaitForSingleObject(hEvent, 300) = WAIT_OBJECT_0) Then
 
                 ' Both of High & Low Interrupt will trigger the event
                 ' so we must check the status for it.
