@@ -5,7 +5,7 @@ Public Class Form1
     ''' FuncAddress keeps the delegate referenced, so the garbage collector cannot reclaim it while
     ''' EventAPC.dll may still call it.
     ''' </summary>
-    Dim FuncAddress As dele1, ApcReg As Int32  
+    Dim FuncAddress As ApcFunc, ApcReg As Int32  
 
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         FuncAddress = AddressOf MyApcFunction
