@@ -39,7 +39,7 @@ Public Class Form1
             Exit Sub
         End If
 
-        lblTotalboard.Text = CInt(wTotalBoards)
+        lblTotalboard.Text = wTotalBoards
         ' Board numbers are zero-based. The check above ensures this maximum is at least 0.
         nudActiveBoard.Maximum = wTotalBoards - 1
         nudActiveBoard.Minimum = 0
